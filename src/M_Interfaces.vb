@@ -19,6 +19,8 @@ Module m_interfaces
                 'define the Reader
                 MyReader.TextFieldType = FileIO.FieldType.Delimited
                 MyReader.SetDelimiters(",")
+                ' The first line is the header that savefile and Create_Default_CSV write, not a button.
+                MyReader.ReadLine()
                 Dim currentRow As String()
                 ' Loop through the fields in the file.
                 Dim counter As Integer = 0

@@ -71,7 +71,7 @@ Public Class f_main_config
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         Try
-            If SaveFileDialog1.ShowDialog Then
+            If SaveFileDialog1.ShowDialog = DialogResult.OK Then
                 savefile(SaveFileDialog1.FileName)
                 MsgBox("Success!" & vbCrLf & SaveFileDialog1.FileName & vbCrLf & "Saved", Title:="Config Saved")
             End If
@@ -82,7 +82,7 @@ Public Class f_main_config
 
     Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         Try
-            If OpenFileDialog1.ShowDialog Then
+            If OpenFileDialog1.ShowDialog = DialogResult.OK Then
                 Dim file As String = OpenFileDialog1.FileName
                 ' If the load fails, current_config and the title keep the old file, but the form
                 ' is still refreshed from the live config.
