@@ -65,20 +65,20 @@ Module m_interfaces
             Dim file As System.IO.StreamWriter
             file = New System.IO.StreamWriter(filepath)
             ' A header plus exactly twelve rows, one per row of text boxes, in box order 1 to 12.
-            ' Field text is written as typed, with no quoting.
+            ' CsvLine quotes a field that holds a comma or a quote, so Loadfile reads it back as typed.
             file.WriteLine("Button,Button_Description,Syrinscape_URI,Image_Location")
-            file.WriteLine(f_main_config.Key1.Text & "," & f_main_config.Description1.Text & "," & f_main_config.URI1.Text & "," & f_main_config.Image1.Text)
-            file.WriteLine(f_main_config.Key2.Text & "," & f_main_config.Description2.Text & "," & f_main_config.URI2.Text & "," & f_main_config.image2.Text)
-            file.WriteLine(f_main_config.Key3.Text & "," & f_main_config.Description3.Text & "," & f_main_config.URI3.Text & "," & f_main_config.image3.Text)
-            file.WriteLine(f_main_config.key4.Text & "," & f_main_config.Description4.Text & "," & f_main_config.URI4.Text & "," & f_main_config.image4.Text)
-            file.WriteLine(f_main_config.key5.Text & "," & f_main_config.Description5.Text & "," & f_main_config.URI5.Text & "," & f_main_config.image5.Text)
-            file.WriteLine(f_main_config.key6.Text & "," & f_main_config.Description6.Text & "," & f_main_config.URI6.Text & "," & f_main_config.image6.Text)
-            file.WriteLine(f_main_config.key7.Text & "," & f_main_config.Description7.Text & "," & f_main_config.URI7.Text & "," & f_main_config.image7.Text)
-            file.WriteLine(f_main_config.key8.Text & "," & f_main_config.Description8.Text & "," & f_main_config.URI8.Text & "," & f_main_config.image8.Text)
-            file.WriteLine(f_main_config.key9.Text & "," & f_main_config.Description9.Text & "," & f_main_config.URI9.Text & "," & f_main_config.image9.Text)
-            file.WriteLine(f_main_config.key10.Text & "," & f_main_config.Description10.Text & "," & f_main_config.URI10.Text & "," & f_main_config.image10.Text)
-            file.WriteLine(f_main_config.key11.Text & "," & f_main_config.Description11.Text & "," & f_main_config.URI11.Text & "," & f_main_config.image11.Text)
-            file.WriteLine(f_main_config.key12.Text & "," & f_main_config.Description12.Text & "," & f_main_config.URI12.Text & "," & f_main_config.image12.Text)
+            file.WriteLine(CsvLine(f_main_config.Key1.Text, f_main_config.Description1.Text, f_main_config.URI1.Text, f_main_config.Image1.Text))
+            file.WriteLine(CsvLine(f_main_config.Key2.Text, f_main_config.Description2.Text, f_main_config.URI2.Text, f_main_config.image2.Text))
+            file.WriteLine(CsvLine(f_main_config.Key3.Text, f_main_config.Description3.Text, f_main_config.URI3.Text, f_main_config.image3.Text))
+            file.WriteLine(CsvLine(f_main_config.key4.Text, f_main_config.Description4.Text, f_main_config.URI4.Text, f_main_config.image4.Text))
+            file.WriteLine(CsvLine(f_main_config.key5.Text, f_main_config.Description5.Text, f_main_config.URI5.Text, f_main_config.image5.Text))
+            file.WriteLine(CsvLine(f_main_config.key6.Text, f_main_config.Description6.Text, f_main_config.URI6.Text, f_main_config.image6.Text))
+            file.WriteLine(CsvLine(f_main_config.key7.Text, f_main_config.Description7.Text, f_main_config.URI7.Text, f_main_config.image7.Text))
+            file.WriteLine(CsvLine(f_main_config.key8.Text, f_main_config.Description8.Text, f_main_config.URI8.Text, f_main_config.image8.Text))
+            file.WriteLine(CsvLine(f_main_config.key9.Text, f_main_config.Description9.Text, f_main_config.URI9.Text, f_main_config.image9.Text))
+            file.WriteLine(CsvLine(f_main_config.key10.Text, f_main_config.Description10.Text, f_main_config.URI10.Text, f_main_config.image10.Text))
+            file.WriteLine(CsvLine(f_main_config.key11.Text, f_main_config.Description11.Text, f_main_config.URI11.Text, f_main_config.image11.Text))
+            file.WriteLine(CsvLine(f_main_config.key12.Text, f_main_config.Description12.Text, f_main_config.URI12.Text, f_main_config.image12.Text))
 
 
             file.Close()
@@ -86,6 +86,11 @@ Module m_interfaces
         Catch x As Exception
             Return False
         End Try
+    End Function
+    ' Joins the fields with commas. A field holding a comma or a quote goes in quotes, with its own
+    ' quotes doubled, as TextFieldParser expects.
+    Function CsvLine(ParamArray fields As String()) As String
+        Return String.Join(",", fields.Select(Function(field) If(field.Contains(",") OrElse field.Contains(""""), """" & field.Replace("""", """""") & """", field)))
     End Function
     '----------------------------------------------------------------------------------------------
     '

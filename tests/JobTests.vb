@@ -44,14 +44,15 @@ Public Class JobTests
         Run(Sub()
                 Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".csv")
                 Dim f = Start()
-                f.Description3.Text = "changed"
+                f.Description3.Text = "changed, ""twice"""
                 f.SaveFileDialog1.FileName = path
                 Dim titles = Answering(Sub() f.SaveToolStripMenuItem.PerformClick(), "Save", "OK", "OK")
                 Assert.Equal("Config Saved", titles.Last)
                 Dim lines = File.ReadAllLines(path)
                 Assert.Equal("Button,Button_Description,Syrinscape_URI,Image_Location", lines(0))
-                Assert.Equal(Rows(f), lines.Skip(1))
-                Assert.StartsWith("3,changed,", lines(3))
+                Assert.Equal(13, lines.Length)
+                Assert.True(Loadfile(path))
+                Assert.Equal(Rows(f), LiveConfig.Buttons.Select(Function(b) String.Join(",", b.Button_KEY, b.Button_DESC, b.Button_URI, b.Button_ImageLocation)))
             End Sub)
     End Sub
 
