@@ -72,8 +72,11 @@ Public Class f_main_config
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         Try
             If SaveFileDialog1.ShowDialog = DialogResult.OK Then
-                savefile(SaveFileDialog1.FileName)
-                MsgBox("Success!" & vbCrLf & SaveFileDialog1.FileName & vbCrLf & "Saved", Title:="Config Saved")
+                If savefile(SaveFileDialog1.FileName) Then
+                    MsgBox("Success!" & vbCrLf & SaveFileDialog1.FileName & vbCrLf & "Saved", Title:="Config Saved")
+                Else
+                    Log("Could not save " & SaveFileDialog1.FileName)
+                End If
             End If
         Catch ex As Exception
             Log(ex.Message)
@@ -84,15 +87,15 @@ Public Class f_main_config
         Try
             If OpenFileDialog1.ShowDialog = DialogResult.OK Then
                 Dim file As String = OpenFileDialog1.FileName
-                ' If the load fails, current_config and the title keep the old file, but the form
-                ' is still refreshed from the live config.
+                ' If the load fails, current_config and the title keep the old file and no success
+                ' message is shown, but the form is still refreshed from the live config.
                 If Loadfile(file) Then
                     current_config = file
                     Me.Text = "Config: " & current_config
+                    MsgBox("Success!" & vbCrLf & current_config & vbCrLf & "Set as current config", Title:="Config Loaded")
                 End If
                 live_config_to_GUI()
             End If
-            MsgBox("Success!" & vbCrLf & current_config & vbCrLf & "Set as current config", Title:="Config Loaded")
         Catch ex As Exception
             Log(ex.Message)
         End Try

@@ -53,6 +53,11 @@ Public Class JobTests
                 Assert.Equal(13, lines.Length)
                 Assert.True(Loadfile(path))
                 Assert.Equal(Rows(f), LiveConfig.Buttons.Select(Function(b) String.Join(",", b.Button_KEY, b.Button_DESC, b.Button_URI, b.Button_ImageLocation)))
+                ' A file cannot hold a folder, so this save fails.
+                f.SaveFileDialog1.FileName = path & "/more.csv"
+                titles = Answering(Sub() f.SaveToolStripMenuItem.PerformClick(), "Save", "OK", "OK")
+                Assert.DoesNotContain("Config Saved", titles)
+                Assert.StartsWith("Could not save", f.LiveLog.Text)
             End Sub)
     End Sub
 
@@ -64,7 +69,7 @@ Public Class JobTests
                 f.SaveFileDialog1.FileName = path
                 Assert.Equal({"Save As"}, Answering(Sub() f.SaveToolStripMenuItem.PerformClick(), "Cancel"))
                 Assert.False(File.Exists(path))
-                Answering(Sub() f.OpenToolStripMenuItem.PerformClick(), "Cancel", "OK")
+                Answering(Sub() f.OpenToolStripMenuItem.PerformClick(), "Cancel")
                 Assert.Equal(12, LiveConfig.Buttons.Count)
                 Assert.Equal(ProgramFolder & "\default.csv", current_config)
                 Assert.Equal("", f.LiveLog.Text)
