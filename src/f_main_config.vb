@@ -3,7 +3,7 @@ Public Class f_main_config
     ''' The order matters. A missing config file is created first so Loadfile has something to read,
     ''' and Loaded is set last so the box events raised while filling the form are ignored.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub f_main_config_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "Config: " & current_config
         If Not My.Computer.FileSystem.FileExists(current_config) Then
             Create_Default_CSV()
@@ -270,7 +270,7 @@ Public Class f_main_config
     End Sub
 
 
-    Private Sub nostrech_CheckedChanged(sender As Object, e As EventArgs) Handles nostretch.CheckedChanged
+    Private Sub nostretch_CheckedChanged(sender As Object, e As EventArgs) Handles nostretch.CheckedChanged
         If stretch.Checked Then
             f_video.Image.SizeMode = PictureBoxSizeMode.StretchImage
         End If
